@@ -543,6 +543,138 @@ Partial Public Class Dati_anelli1DataSet
         Return type
     End Function
     
+    Public Delegate Sub AbbuoniRowChangeEventHandler(ByVal sender As Object, ByVal e As AbbuoniRowChangeEvent)
+    
+    Public Delegate Sub AgentiRowChangeEventHandler(ByVal sender As Object, ByVal e As AgentiRowChangeEvent)
+    
+    Public Delegate Sub ArticoliRowChangeEventHandler(ByVal sender As Object, ByVal e As ArticoliRowChangeEvent)
+    
+    Public Delegate Sub ARTICOLI_ANELLI_MAESTRORowChangeEventHandler(ByVal sender As Object, ByVal e As ARTICOLI_ANELLI_MAESTRORowChangeEvent)
+    
+    Public Delegate Sub AutoRowChangeEventHandler(ByVal sender As Object, ByVal e As AutoRowChangeEvent)
+    
+    Public Delegate Sub AziendeRowChangeEventHandler(ByVal sender As Object, ByVal e As AziendeRowChangeEvent)
+    
+    Public Delegate Sub BancheRowChangeEventHandler(ByVal sender As Object, ByVal e As BancheRowChangeEvent)
+    
+    Public Delegate Sub BlocchiRowChangeEventHandler(ByVal sender As Object, ByVal e As BlocchiRowChangeEvent)
+    
+    Public Delegate Sub CapRowChangeEventHandler(ByVal sender As Object, ByVal e As CapRowChangeEvent)
+    
+    Public Delegate Sub CategorieRowChangeEventHandler(ByVal sender As Object, ByVal e As CategorieRowChangeEvent)
+    
+    Public Delegate Sub Causali_ContRowChangeEventHandler(ByVal sender As Object, ByVal e As Causali_ContRowChangeEvent)
+    
+    Public Delegate Sub Causali_MagaRowChangeEventHandler(ByVal sender As Object, ByVal e As Causali_MagaRowChangeEvent)
+    
+    Public Delegate Sub ClientiRowChangeEventHandler(ByVal sender As Object, ByVal e As ClientiRowChangeEvent)
+    
+    Public Delegate Sub Clienti_aaRowChangeEventHandler(ByVal sender As Object, ByVal e As Clienti_aaRowChangeEvent)
+    
+    Public Delegate Sub ConfigRowChangeEventHandler(ByVal sender As Object, ByVal e As ConfigRowChangeEvent)
+    
+    Public Delegate Sub ConVenditaRowChangeEventHandler(ByVal sender As Object, ByVal e As ConVenditaRowChangeEvent)
+    
+    Public Delegate Sub Corr_SetRowChangeEventHandler(ByVal sender As Object, ByVal e As Corr_SetRowChangeEvent)
+    
+    Public Delegate Sub DayRowChangeEventHandler(ByVal sender As Object, ByVal e As DayRowChangeEvent)
+    
+    Public Delegate Sub DescrizioniRowChangeEventHandler(ByVal sender As Object, ByVal e As DescrizioniRowChangeEvent)
+    
+    Public Delegate Sub DestinazioniRowChangeEventHandler(ByVal sender As Object, ByVal e As DestinazioniRowChangeEvent)
+    
+    Public Delegate Sub Dett_bloccRowChangeEventHandler(ByVal sender As Object, ByVal e As Dett_bloccRowChangeEvent)
+    
+    Public Delegate Sub Dett_blocc1RowChangeEventHandler(ByVal sender As Object, ByVal e As Dett_blocc1RowChangeEvent)
+    
+    Public Delegate Sub DistbaseRowChangeEventHandler(ByVal sender As Object, ByVal e As DistbaseRowChangeEvent)
+    
+    Public Delegate Sub EffettiRowChangeEventHandler(ByVal sender As Object, ByVal e As EffettiRowChangeEvent)
+    
+    Public Delegate Sub FamiglieRowChangeEventHandler(ByVal sender As Object, ByVal e As FamiglieRowChangeEvent)
+    
+    Public Delegate Sub FattureRowChangeEventHandler(ByVal sender As Object, ByVal e As FattureRowChangeEvent)
+    
+    Public Delegate Sub Fatture_DettRowChangeEventHandler(ByVal sender As Object, ByVal e As Fatture_DettRowChangeEvent)
+    
+    Public Delegate Sub Foglio1RowChangeEventHandler(ByVal sender As Object, ByVal e As Foglio1RowChangeEvent)
+    
+    Public Delegate Sub FornitoriRowChangeEventHandler(ByVal sender As Object, ByVal e As FornitoriRowChangeEvent)
+    
+    Public Delegate Sub Fornitori_aaRowChangeEventHandler(ByVal sender As Object, ByVal e As Fornitori_aaRowChangeEvent)
+    
+    Public Delegate Sub GiornalIvaRowChangeEventHandler(ByVal sender As Object, ByVal e As GiornalIvaRowChangeEvent)
+    
+    Public Delegate Sub IvaRowChangeEventHandler(ByVal sender As Object, ByVal e As IvaRowChangeEvent)
+    
+    Public Delegate Sub LineeRowChangeEventHandler(ByVal sender As Object, ByVal e As LineeRowChangeEvent)
+    
+    Public Delegate Sub LingueRowChangeEventHandler(ByVal sender As Object, ByVal e As LingueRowChangeEvent)
+    
+    Public Delegate Sub ListiniRowChangeEventHandler(ByVal sender As Object, ByVal e As ListiniRowChangeEvent)
+    
+    Public Delegate Sub Listini_DettRowChangeEventHandler(ByVal sender As Object, ByVal e As Listini_DettRowChangeEvent)
+    
+    Public Delegate Sub MagazziniRowChangeEventHandler(ByVal sender As Object, ByVal e As MagazziniRowChangeEvent)
+    
+    Public Delegate Sub magazzinoRowChangeEventHandler(ByVal sender As Object, ByVal e As magazzinoRowChangeEvent)
+    
+    Public Delegate Sub magazzino_dettRowChangeEventHandler(ByVal sender As Object, ByVal e As magazzino_dettRowChangeEvent)
+    
+    Public Delegate Sub Magazzino_Dett_oldRowChangeEventHandler(ByVal sender As Object, ByVal e As Magazzino_Dett_oldRowChangeEvent)
+    
+    Public Delegate Sub Magazzino_oldRowChangeEventHandler(ByVal sender As Object, ByVal e As Magazzino_oldRowChangeEvent)
+    
+    Public Delegate Sub NazioniRowChangeEventHandler(ByVal sender As Object, ByVal e As NazioniRowChangeEvent)
+    
+    Public Delegate Sub OperaiRowChangeEventHandler(ByVal sender As Object, ByVal e As OperaiRowChangeEvent)
+    
+    Public Delegate Sub Ordini_CliRowChangeEventHandler(ByVal sender As Object, ByVal e As Ordini_CliRowChangeEvent)
+    
+    Public Delegate Sub PagamentiRowChangeEventHandler(ByVal sender As Object, ByVal e As PagamentiRowChangeEvent)
+    
+    Public Delegate Sub Pagamenti_AutoRowChangeEventHandler(ByVal sender As Object, ByVal e As Pagamenti_AutoRowChangeEvent)
+    
+    Public Delegate Sub Piano_CEERowChangeEventHandler(ByVal sender As Object, ByVal e As Piano_CEERowChangeEvent)
+    
+    Public Delegate Sub piano_contiRowChangeEventHandler(ByVal sender As Object, ByVal e As piano_contiRowChangeEvent)
+    
+    Public Delegate Sub Prima_Nota__OldRowChangeEventHandler(ByVal sender As Object, ByVal e As Prima_Nota__OldRowChangeEvent)
+    
+    Public Delegate Sub Prima_NotaRowChangeEventHandler(ByVal sender As Object, ByVal e As Prima_NotaRowChangeEvent)
+    
+    Public Delegate Sub Progr_StpRowChangeEventHandler(ByVal sender As Object, ByVal e As Progr_StpRowChangeEvent)
+    
+    Public Delegate Sub Riferimenti_CRowChangeEventHandler(ByVal sender As Object, ByVal e As Riferimenti_CRowChangeEvent)
+    
+    Public Delegate Sub Riferimenti_FRowChangeEventHandler(ByVal sender As Object, ByVal e As Riferimenti_FRowChangeEvent)
+    
+    Public Delegate Sub SaldiRowChangeEventHandler(ByVal sender As Object, ByVal e As SaldiRowChangeEvent)
+    
+    Public Delegate Sub SettaggiRowChangeEventHandler(ByVal sender As Object, ByVal e As SettaggiRowChangeEvent)
+    
+    Public Delegate Sub SocietaRowChangeEventHandler(ByVal sender As Object, ByVal e As SocietaRowChangeEvent)
+    
+    Public Delegate Sub Tipi_DocumentoRowChangeEventHandler(ByVal sender As Object, ByVal e As Tipi_DocumentoRowChangeEvent)
+    
+    Public Delegate Sub Tipo_colliRowChangeEventHandler(ByVal sender As Object, ByVal e As Tipo_colliRowChangeEvent)
+    
+    Public Delegate Sub Tipo_LavRowChangeEventHandler(ByVal sender As Object, ByVal e As Tipo_LavRowChangeEvent)
+    
+    Public Delegate Sub Tipo_pedaneRowChangeEventHandler(ByVal sender As Object, ByVal e As Tipo_pedaneRowChangeEvent)
+    
+    Public Delegate Sub Tipo_StipendiRowChangeEventHandler(ByVal sender As Object, ByVal e As Tipo_StipendiRowChangeEvent)
+    
+    Public Delegate Sub TrasportatoriRowChangeEventHandler(ByVal sender As Object, ByVal e As TrasportatoriRowChangeEvent)
+    
+    Public Delegate Sub UniMisRowChangeEventHandler(ByVal sender As Object, ByVal e As UniMisRowChangeEvent)
+    
+    Public Delegate Sub UtentiRowChangeEventHandler(ByVal sender As Object, ByVal e As UtentiRowChangeEvent)
+    
+    Public Delegate Sub ValuteRowChangeEventHandler(ByVal sender As Object, ByVal e As ValuteRowChangeEvent)
+    
+    Public Delegate Sub vuotoRowChangeEventHandler(ByVal sender As Object, ByVal e As vuotoRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

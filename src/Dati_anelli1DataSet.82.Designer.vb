@@ -10,6 +10,549 @@ Partial Public Class Dati_anelli1DataSet
         Private tablePrima_Nota As Prima_NotaDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePrima_Nota = CType(Me.Table,Prima_NotaDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Codi() As Integer
+            Get
+                Return CType(Me(Me.tablePrima_Nota.Pn_CodiColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_CodiColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Regi() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_RegiColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Regi' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_RegiColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Tipo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_TipoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Tipo' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_TipoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Data_Reg() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Data_RegColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Data_Reg' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Data_RegColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Num_Reg() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Num_RegColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Num_Reg' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Num_RegColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Giva() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_GivaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Giva' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_GivaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_TipFatt() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_TipFattColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_TipFatt' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_TipFattColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Data_Docu() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Data_DocuColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Data_Docu' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Data_DocuColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Num_Docu() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Num_DocuColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Num_Docu' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Num_DocuColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Causale() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_CausaleColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Causale' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_CausaleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Paga() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_PagaColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Paga' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_PagaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Ana() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_AnaColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Ana' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_AnaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Riga() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_RigaColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Riga' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_RigaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Conto() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_ContoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Conto' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_ContoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Dare() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_DareColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Dare' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_DareColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Avere() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_AvereColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Avere' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_AvereColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Desc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_DescColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Desc' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_DescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Cod_Iva() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Cod_IvaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Cod_Iva' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Cod_IvaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Tip_Rig() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Tip_RigColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Tip_Rig' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Tip_RigColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Rig_Col() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Rig_ColColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Rig_Col' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Rig_ColColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Rig_Col_inde() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Rig_Col_indeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Rig_Col_inde' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Rig_Col_indeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Fatt_Colle() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Fatt_ColleColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Fatt_Colle' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Fatt_ColleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Flg_Iva() As Byte
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Flg_IvaColumn),Byte)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Flg_Iva' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Flg_IvaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Flg_Gio() As Byte
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Flg_GioColumn),Byte)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Flg_Gio' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Flg_GioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pn_Prog_Gio() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.Pn_Prog_GioColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pn_Prog_Gio' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.Pn_Prog_GioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property s_ColLineage() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.s_ColLineageColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's_ColLineage' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.s_ColLineageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property s_Generation() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.s_GenerationColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's_Generation' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.s_GenerationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property s_GUID() As Global.System.Guid
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.s_GUIDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's_GUID' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.s_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property s_Lineage() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrima_Nota.s_LineageColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's_Lineage' nella tabella 'Prima_Nota' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrima_Nota.s_LineageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_RegiNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_RegiColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_RegiNull()
+            Me(Me.tablePrima_Nota.Pn_RegiColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_TipoNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_TipoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_TipoNull()
+            Me(Me.tablePrima_Nota.Pn_TipoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_Data_RegNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_Data_RegColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_Data_RegNull()
+            Me(Me.tablePrima_Nota.Pn_Data_RegColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_Num_RegNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_Num_RegColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_Num_RegNull()
+            Me(Me.tablePrima_Nota.Pn_Num_RegColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_GivaNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_GivaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_GivaNull()
+            Me(Me.tablePrima_Nota.Pn_GivaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_TipFattNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_TipFattColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_TipFattNull()
+            Me(Me.tablePrima_Nota.Pn_TipFattColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_Data_DocuNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_Data_DocuColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_Data_DocuNull()
+            Me(Me.tablePrima_Nota.Pn_Data_DocuColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_Num_DocuNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_Num_DocuColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_Num_DocuNull()
+            Me(Me.tablePrima_Nota.Pn_Num_DocuColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_CausaleNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_CausaleColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_CausaleNull()
+            Me(Me.tablePrima_Nota.Pn_CausaleColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_PagaNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_PagaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_PagaNull()
+            Me(Me.tablePrima_Nota.Pn_PagaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_AnaNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_AnaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_AnaNull()
+            Me(Me.tablePrima_Nota.Pn_AnaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_RigaNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_RigaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_RigaNull()
+            Me(Me.tablePrima_Nota.Pn_RigaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_ContoNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_ContoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPn_ContoNull()
+            Me(Me.tablePrima_Nota.Pn_ContoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPn_DareNull() As Boolean
+            Return Me.IsNull(Me.tablePrima_Nota.Pn_DareColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetPn_DareNull()
             Me(Me.tablePrima_Nota.Pn_DareColumn) = Global.System.Convert.DBNull
         End Sub
